@@ -1,0 +1,195 @@
+Imports System.IO, DevComponents.DotNetBar
+
+Public Class FrmManageBell
+    Dim dboard As FrmDashboard
+
+
+    Function bellPath() As String
+
+        ' Uses the process working directory, not the executable's folder, so every bell path
+        ' moves if that directory changes. The trailing backslash lets callers append a bare file
+        ' name, e.g. "C:\Bell" gives "C:\Bell\Lec.mp3".
+        Return Environment.CurrentDirectory & "\"
+    End Function
+
+    ''' <summary>
+    ''' The header is always "School Bell". The title argument is passed third and the message
+    ''' fourth.
+    ''' </summary>
+    Private Function CreateTaskDialogIngo(ByVal msg As String, ByVal icon As DevComponents.DotNetBar.eTaskDialogIcon, ByVal button As DevComponents.DotNetBar.eTaskDialogButton, ByVal title As String) As DevComponents.DotNetBar.TaskDialogInfo
+        Dim tkInfo As DevComponents.DotNetBar.TaskDialogInfo
+
+        tkInfo = New DevComponents.DotNetBar.TaskDialogInfo("School Bell", icon, title, msg, button)
+        Return tkInfo
+    End Function
+
+
+    Sub setParentForm(ByRef tmp As FrmDashboard)
+        dboard = tmp
+    End Sub
+
+    Private Sub FrmManageBell_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        setButtons()
+    End Sub
+
+    ''' <summary>
+    ''' Play and delete are enabled only while the matching file exists on disk. Rerun this after
+    ''' any copy or delete so the buttons match the folder.
+    ''' </summary>
+    Private Sub setButtons()
+        btnPlayLec.Enabled = CheckBell("Lec")
+        btnPlayBreak.Enabled = CheckBell("Break")
+        btnPlayDism.Enabled = CheckBell("Dism")
+
+        btnDelLec.Enabled = CheckBell("Lec")
+        btnDelBreak.Enabled = CheckBell("Break")
+        btnDellDism.Enabled = CheckBell("Dism")
+    End Sub
+
+    ''' <summary>
+    ''' The type names are case-sensitive and must be "Lec", "Break" or "Dism". Any other value
+    ''' returns False and so disables the button.
+    ''' </summary>
+    Private Function CheckBell(belltype As String) As Boolean
+        Dim result As Boolean = False
+        If belltype.Equals("Lec") Then
+            result = File.Exists(GetLectureMP3)
+        ElseIf belltype.Equals("Break") Then
+            result = File.Exists(GetBreakMP3)
+        ElseIf belltype.Equals("Dism") Then
+            result = File.Exists(GetDismMP3)
+        End If
+
+        Return result
+
+    End Function
+
+    Private Sub btnSelectLec_Click(sender As Object, e As EventArgs) Handles btnSelectLec.Click
+        Using openMP3Dialog As New OpenFileDialog
+            openMP3Dialog.Title = "Select Lecture Bell"
+            openMP3Dialog.Filter = "MP3 Files (*.mp3)|*.mp3"
+            openMP3Dialog.Multiselect = False
+            ' Without this, browsing in the dialog can change the working directory that bellPath
+            ' reads, so the copy would land in the folder the user browsed to.
+            openMP3Dialog.RestoreDirectory = True
+            If openMP3Dialog.ShowDialog = Windows.Forms.DialogResult.OK Then
+                Dim filesourcePath As [String] = openMP3Dialog.FileName
+                Dim filedestPath As String = filesourcePath
+                Dim lecDestpath As String = GetLectureMP3()
+                ' File.Copy without overwrite throws if the destination exists, so an earlier bell
+                ' is removed first.
+                If File.Exists(lecDestpath) Then
+                    File.Delete(lecDestpath)
+                End If
+                File.Copy(filedestPath, lecDestpath)
+
+
+                setButtons()
+
+            End If
+
+
+        End Using
+    End Sub
+
+    Private Sub btnSelectBreak_Click(sender As Object, e As EventArgs) Handles btnSelectBreak.Click
+        Using openMP3Dialog As New OpenFileDialog
+            openMP3Dialog.Title = "Select Break Bell"
+            openMP3Dialog.Filter = "MP3 Files (*.mp3)|*.mp3"
+            openMP3Dialog.Multiselect = False
+            openMP3Dialog.RestoreDirectory = True
+            If openMP3Dialog.ShowDialog = Windows.Forms.DialogResult.OK Then
+                Dim filesourcePath As [String] = openMP3Dialog.FileName
+                Dim filedestPath As String = filesourcePath
+                Dim breakDestpath As String = GetBreakMP3()
+                If File.Exists(breakDestpath) Then
+                    File.Delete(breakDestpath)
+                End If
+                File.Copy(filedestPath, breakDestpath)
+
+                setButtons()
+            End If
+
+
+        End Using
+    End Sub
+
+    Private Sub btnSelectDism_Click(sender As Object, e As EventArgs) Handles btnSelectDism.Click
+        Using openMP3Dialog As New OpenFileDialog
+            openMP3Dialog.Title = "Select School Dismisal Bell"
+            openMP3Dialog.Filter = "MP3 Files (*.mp3)|*.mp3"
+            openMP3Dialog.Multiselect = False
+            openMP3Dialog.RestoreDirectory = True
+            If openMP3Dialog.ShowDialog = Windows.Forms.DialogResult.OK Then
+                Dim filesourcePath As [String] = openMP3Dialog.FileName
+                Dim filedestPath As String = filesourcePath
+                Dim DismDestpath As String = GetDismMP3()
+                If File.Exists(DismDestpath) Then
+                    File.Delete(DismDestpath)
+                End If
+                File.Copy(filedestPath, DismDestpath)
+
+                setButtons()
+            End If
+
+
+        End Using
+    End Sub
+
+    Private Sub btnDelLec_Click(sender As Object, e As EventArgs) Handles btnDelLec.Click
+        ' Does nothing if the file is already gone.
+        If File.Exists(GetLectureMP3) Then
+            File.Delete(GetLectureMP3)
+            setButtons()
+        End If
+    End Sub
+
+    Private Function GetLectureMP3() As String
+
+        Return bellPath() & "Lec.mp3"
+    End Function
+
+    Private Function GetBreakMP3() As String
+
+        Return bellPath() & "Break.mp3"
+    End Function
+    Private Function GetDismMP3() As String
+
+        Return bellPath() & "Dism.mp3"
+    End Function
+    Private Sub btnDelBreak_Click(sender As Object, e As EventArgs) Handles btnDelBreak.Click
+        If File.Exists(GetBreakMP3) Then
+            File.Delete(GetBreakMP3)
+            setButtons()
+        End If
+    End Sub
+
+    Private Sub btnDellDism_Click(sender As Object, e As EventArgs) Handles btnDellDism.Click
+        If File.Exists(GetDismMP3) Then
+            File.Delete(GetDismMP3)
+            setButtons()
+        End If
+    End Sub
+
+    Private Sub btnPlayLec_Click(sender As Object, e As EventArgs) Handles btnPlayLec.Click
+        ' Checks again because the file can be removed after the buttons were last set.
+        If File.Exists(GetLectureMP3) Then
+            AxWindowsMediaPlayer1.URL = GetLectureMP3()
+            AxWindowsMediaPlayer1.Ctlcontrols.play()
+        End If
+    End Sub
+
+    Private Sub btnPlayBreak_Click(sender As Object, e As EventArgs) Handles btnPlayBreak.Click
+        If File.Exists(GetBreakMP3) Then
+            AxWindowsMediaPlayer1.URL = GetBreakMP3()
+            AxWindowsMediaPlayer1.Ctlcontrols.play()
+        End If
+    End Sub
+
+    Private Sub btnPlayDism_Click(sender As Object, e As EventArgs) Handles btnPlayDism.Click
+        If File.Exists(GetDismMP3) Then
+            AxWindowsMediaPlayer1.URL = GetDismMP3()
+            AxWindowsMediaPlayer1.Ctlcontrols.play()
+        End If
+    End Sub
+End Class
