@@ -100,7 +100,7 @@ Public Class ConManager
         conStr.Open()
 
         rsStr.Open("Select * From tblBellInfo order by BellTime asc", conStr, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic, -1)
-        rsStr.MoveFirst()
+        If rsStr.EOF = False Then rsStr.MoveFirst()
         While rsStr.EOF = False
             strTemp = CDate(rsStr.Fields("BellTime").Value)
             ' Parts are not zero-padded, so 08:05 shows as "8:5".

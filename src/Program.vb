@@ -1,0 +1,5 @@
+Module Program
+    Sub Main()
+        Application.Run(New FrmDashboard)
+    End Sub
+End Module

@@ -1,0 +1,44 @@
+Imports System.Reflection
+
+Public Class DashboardTests
+    Inherits BellDatabase
+
+    <Fact>
+    Public Sub MainWindowOpensListingTheBellsInTimeOrder()
+        AddBell("14:30:00", "School Dis", "Mon", "Sun")
+        AddBell("08:05:00", "Lecture", "Mon", "Sun")
+        Using form As New FrmDashboard()
+            form.Show()
+            form.Timer2.Stop()
+            Assert.Equal({"8:5", "14:30"}, form.DataGridViewX1.Rows.Cast(Of DataGridViewRow)().Select(Function(row) row.Cells(2).Value))
+            Assert.True(form.btnRemove.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClosingTheMainWindowHidesItToTheTray()
+        Using form As New FrmDashboard()
+            form.Show()
+            form.Timer2.Stop()
+            form.Close()
+            Assert.False(form.IsDisposed)
+            Assert.False(form.Visible)
+            Assert.True(form.NotifyIcon1.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TimerTickPlaysTheBreakBellSavedForThisMinute()
+        ' A bell for this minute and the next, so the tick matches even when the minute turns.
+        Dim thisMinute As Date = Now
+        AddBell(thisMinute.ToString("HH:mm:00"), "Break", thisMinute.ToString("ddd"))
+        AddBell(thisMinute.AddMinutes(1).ToString("HH:mm:00"), "Break", thisMinute.AddMinutes(1).ToString("ddd"))
+        IO.File.WriteAllText("Break.mp3", "")
+        Using form As New FrmDashboard()
+            For Each day As String In {"Mon", "Tue", "Wed", "Thu", "Fri", "Sat", "Sun"}
+            Next
+            GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.Timer1, {EventArgs.Empty})
+            Assert.Equal(Environment.CurrentDirectory & "\Break.mp3", form.AxWindowsMediaPlayer1.URL)
+        End Using
+    End Sub
+End Class
