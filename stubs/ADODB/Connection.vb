@@ -8,10 +8,8 @@ Namespace ADODB
         Friend Property DataSource As String
 
         Public Sub Open()
-            For Each part As String In ConnectionString.Split(";"c)
-                Dim pair As String() = part.Split(New Char() {"="c}, 2)
-                If pair.Length = 2 AndAlso pair(0).Trim().Equals("Data Source", StringComparison.OrdinalIgnoreCase) Then DataSource = pair(1).Trim()
-            Next
+            Dim settings As New Common.DbConnectionStringBuilder With {.ConnectionString = ConnectionString}
+            DataSource = CStr(settings("Data Source"))
             If Not IO.File.Exists(DataSource) Then Throw New IO.FileNotFoundException("Database file not found", DataSource)
         End Sub
     End Class
