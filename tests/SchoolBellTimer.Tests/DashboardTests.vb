@@ -35,8 +35,6 @@ Public Class DashboardTests
         AddBell(thisMinute.AddMinutes(1).ToString("HH:mm:00"), "Break", thisMinute.AddMinutes(1).ToString("ddd"))
         IO.File.WriteAllText("Break.mp3", "")
         Using form As New FrmDashboard()
-            For Each day As String In {"Mon", "Tue", "Wed", "Thu", "Fri", "Sat", "Sun"}
-            Next
             GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.Timer1, {EventArgs.Empty})
             Assert.Equal(Environment.CurrentDirectory & "\Break.mp3", form.AxWindowsMediaPlayer1.URL)
         End Using
