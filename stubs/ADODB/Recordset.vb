@@ -11,6 +11,7 @@ Namespace ADODB
         Private Shared ReadOnly DateLiteral As New Regex("#([^#]*)#")
         ''' <summary>Access keeps a time with no date on this day.</summary>
         Private Shared ReadOnly DayZero As New Date(1899, 12, 30)
+        Private Const NoCurrentRecord As String = "Either BOF or EOF is True, or the current record has been deleted."
 
         Private _path As String
         Private _data As DataSet
@@ -44,12 +45,12 @@ Namespace ADODB
         End Property
 
         Public Sub MoveFirst()
-            If _rows.Count = 0 Then Throw New InvalidOperationException("Either BOF or EOF is True, or the current record has been deleted.")
+            If _rows.Count = 0 Then Throw New InvalidOperationException(NoCurrentRecord)
             _position = 0
         End Sub
 
         Public Sub MoveNext()
-            If EOF Then Throw New InvalidOperationException("Either BOF or EOF is True, or the current record has been deleted.")
+            If EOF Then Throw New InvalidOperationException(NoCurrentRecord)
             _position += 1
         End Sub
 
@@ -88,7 +89,7 @@ Namespace ADODB
         Friend Function CurrentRow() As DataRow
             If _newRow IsNot Nothing Then Return _newRow
             If EOF OrElse _rows(_position).RowState = DataRowState.Deleted OrElse _rows(_position).RowState = DataRowState.Detached Then
-                Throw New InvalidOperationException("Either BOF or EOF is True, or the current record has been deleted.")
+                Throw New InvalidOperationException(NoCurrentRecord)
             End If
             Return _rows(_position)
         End Function
