@@ -11,9 +11,8 @@ Public Class ConManager
     End Function
 
     Public Function DataBaseFile() As String
-        ' Resolved against the process's current directory, so the file is found only if the
-        ' working directory holds it.
-        DataBaseFile = Environment.CurrentDirectory + "\dbSBInfo.accdb"
+        ' Resolved against the program's own folder, wherever it was started from.
+        DataBaseFile = IO.Path.GetDirectoryName(GetType(ConManager).Assembly.Location) + "\dbSBInfo.accdb"
     End Function
 
     ''' <summary>
@@ -60,6 +59,8 @@ Public Class ConManager
         Threading.Thread.Sleep(500)
         rs.MoveLast()
         InsertNewBell = CInt(rs.Fields("ID").Value)
+        rs.Close()
+        conn.Close()
     End Function
 #End Region
 
@@ -84,6 +85,8 @@ Public Class ConManager
         Catch ex As Exception
             isDuplicatBellEntry = False
         End Try
+        rs.Close()
+        conn.Close()
     End Function
 #End Region
 
@@ -111,6 +114,8 @@ Public Class ConManager
             rowIndex = rowIndex + 1
             rsStr.MoveNext()
         End While
+        rsStr.Close()
+        conStr.Close()
     End Sub
 #End Region
 
@@ -136,6 +141,8 @@ Public Class ConManager
         Catch ex As Exception
             DeleteBellInfo = False
         End Try
+        rs.Close()
+        conn.Close()
     End Function
 #End Region
 
@@ -160,6 +167,8 @@ Public Class ConManager
         Catch ex As Exception
             CheckBellsToPlay = "No"
         End Try
+        rs.Close()
+        conn.Close()
     End Function
 #End Region
 

@@ -8,9 +8,8 @@ Public Class FrmDashboard
 #Region "Functions --"
 
     Public Function bellPath() As String
-        ' This is the process working directory, not necessarily the executable's folder, so the
-        ' bell files are looked up wherever the app was started from.
-        Return Environment.CurrentDirectory & "\"
+        ' The executable's folder, so the bell files are found wherever the app was started from.
+        Return IO.Path.GetDirectoryName(GetType(FrmDashboard).Assembly.Location) & "\"
     End Function
 
     Private Function CreateTaskDialogIngo(ByVal msg As String, ByVal icon As eTaskDialogIcon, ByVal button As eTaskDialogButton, ByVal title As String) As TaskDialogInfo
@@ -180,6 +179,9 @@ Public Class FrmDashboard
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
 
+        ' The next tick is aimed at the start of the coming minute, so the ticks never drift past
+        ' a minute boundary.
+        Timer1.Interval = (60 - Now.Second) * 1000
         ' Hour and Minute are not zero-padded, so 9:05 gives "9:5:00". CheckBellsToPlay receives
         ' exactly that string.
         Dim CurrentTime As String = Now.Hour & ":" & Now.Minute & ":00"
@@ -239,8 +241,8 @@ Public Class FrmDashboard
     End Sub
 
     ''' <summary>
-    ''' Polls every second until the clock reaches second 0, then hands over to the 60000 ms Timer1
-    ''' so its ticks fall near minute boundaries. Timer2 is then stopped and never restarted here.
+    ''' Polls every second until the clock reaches second 0, then hands over to Timer1, which ticks
+    ''' at the start of each minute. Timer2 is then stopped and never restarted here.
     ''' </summary>
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
         If Now.Second = 0 Then

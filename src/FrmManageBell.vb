@@ -6,10 +6,10 @@ Public Class FrmManageBell
 
     Function bellPath() As String
 
-        ' Uses the process working directory, not the executable's folder, so every bell path
-        ' moves if that directory changes. The trailing backslash lets callers append a bare file
-        ' name, e.g. "C:\Bell" gives "C:\Bell\Lec.mp3".
-        Return Environment.CurrentDirectory & "\"
+        ' Uses the executable's folder, so the bell paths stay put wherever the app was started
+        ' from. The trailing backslash lets callers append a bare file name, e.g. "C:\Bell" gives
+        ' "C:\Bell\Lec.mp3".
+        Return IO.Path.GetDirectoryName(GetType(FrmManageBell).Assembly.Location) & "\"
     End Function
 
     ''' <summary>
@@ -26,6 +26,15 @@ Public Class FrmManageBell
 
     Sub setParentForm(ByRef tmp As FrmDashboard)
         dboard = tmp
+    End Sub
+
+    ''' <summary>
+    ''' A media player keeps the last file it played open, so both players let go of it before a
+    ''' bell file is deleted.
+    ''' </summary>
+    Private Sub closePlayers()
+        AxWindowsMediaPlayer1.close()
+        dboard.AxWindowsMediaPlayer1.close()
     End Sub
 
     Private Sub FrmManageBell_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -69,16 +78,18 @@ Public Class FrmManageBell
             openMP3Dialog.Title = "Select Lecture Bell"
             openMP3Dialog.Filter = "MP3 Files (*.mp3)|*.mp3"
             openMP3Dialog.Multiselect = False
-            ' Without this, browsing in the dialog can change the working directory that bellPath
-            ' reads, so the copy would land in the folder the user browsed to.
+            ' Puts the working directory back after browsing in the dialog.
             openMP3Dialog.RestoreDirectory = True
             If openMP3Dialog.ShowDialog = Windows.Forms.DialogResult.OK Then
                 Dim filesourcePath As [String] = openMP3Dialog.FileName
                 Dim filedestPath As String = filesourcePath
                 Dim lecDestpath As String = GetLectureMP3()
+                ' Nothing to copy when the chosen file is the bell itself.
+                If Path.GetFullPath(filedestPath).Equals(Path.GetFullPath(lecDestpath), StringComparison.OrdinalIgnoreCase) Then Exit Sub
                 ' File.Copy without overwrite throws if the destination exists, so an earlier bell
                 ' is removed first.
                 If File.Exists(lecDestpath) Then
+                    closePlayers()
                     File.Delete(lecDestpath)
                 End If
                 File.Copy(filedestPath, lecDestpath)
@@ -102,7 +113,10 @@ Public Class FrmManageBell
                 Dim filesourcePath As [String] = openMP3Dialog.FileName
                 Dim filedestPath As String = filesourcePath
                 Dim breakDestpath As String = GetBreakMP3()
+                ' Nothing to copy when the chosen file is the bell itself.
+                If Path.GetFullPath(filedestPath).Equals(Path.GetFullPath(breakDestpath), StringComparison.OrdinalIgnoreCase) Then Exit Sub
                 If File.Exists(breakDestpath) Then
+                    closePlayers()
                     File.Delete(breakDestpath)
                 End If
                 File.Copy(filedestPath, breakDestpath)
@@ -124,7 +138,10 @@ Public Class FrmManageBell
                 Dim filesourcePath As [String] = openMP3Dialog.FileName
                 Dim filedestPath As String = filesourcePath
                 Dim DismDestpath As String = GetDismMP3()
+                ' Nothing to copy when the chosen file is the bell itself.
+                If Path.GetFullPath(filedestPath).Equals(Path.GetFullPath(DismDestpath), StringComparison.OrdinalIgnoreCase) Then Exit Sub
                 If File.Exists(DismDestpath) Then
+                    closePlayers()
                     File.Delete(DismDestpath)
                 End If
                 File.Copy(filedestPath, DismDestpath)
@@ -139,6 +156,7 @@ Public Class FrmManageBell
     Private Sub btnDelLec_Click(sender As Object, e As EventArgs) Handles btnDelLec.Click
         ' Does nothing if the file is already gone.
         If File.Exists(GetLectureMP3) Then
+            closePlayers()
             File.Delete(GetLectureMP3)
             setButtons()
         End If
@@ -159,6 +177,7 @@ Public Class FrmManageBell
     End Function
     Private Sub btnDelBreak_Click(sender As Object, e As EventArgs) Handles btnDelBreak.Click
         If File.Exists(GetBreakMP3) Then
+            closePlayers()
             File.Delete(GetBreakMP3)
             setButtons()
         End If
@@ -166,6 +185,7 @@ Public Class FrmManageBell
 
     Private Sub btnDellDism_Click(sender As Object, e As EventArgs) Handles btnDellDism.Click
         If File.Exists(GetDismMP3) Then
+            closePlayers()
             File.Delete(GetDismMP3)
             setButtons()
         End If

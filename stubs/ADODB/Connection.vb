@@ -12,6 +12,10 @@ Namespace ADODB
             DataSource = CStr(settings("Data Source"))
             If Not IO.File.Exists(DataSource) Then Throw New IO.FileNotFoundException("Database file not found", DataSource)
         End Sub
+
+        Public Sub Close()
+            DataSource = Nothing
+        End Sub
     End Class
 
     Public Class ConnectionClass

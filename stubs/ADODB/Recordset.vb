@@ -86,6 +86,13 @@ Namespace ADODB
             _data.WriteXml(_path, XmlWriteMode.WriteSchema)
         End Sub
 
+        ''' <summary>Lets go of the rows read by Open.</summary>
+        Public Sub Close()
+            _rows.Clear()
+            _data = Nothing
+            _table = Nothing
+        End Sub
+
         Friend Function CurrentRow() As DataRow
             If _newRow IsNot Nothing Then Return _newRow
             If EOF OrElse _rows(_position).RowState = DataRowState.Deleted OrElse _rows(_position).RowState = DataRowState.Detached Then

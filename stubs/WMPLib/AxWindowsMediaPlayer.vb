@@ -15,6 +15,11 @@ Namespace AxWMPLib
             End Get
         End Property
 
+        ''' <summary>Closes the file last played, leaving no file loaded.</summary>
+        Public Sub close()
+            URL = ""
+        End Sub
+
         Public Sub BeginInit() Implements ComponentModel.ISupportInitialize.BeginInit
         End Sub
 

@@ -1,20 +1,19 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Runs each test in a new temporary current directory holding a copy of the shipped, empty
-''' database, as the program finds it when started from that folder.
+''' Runs each test on the shipped, empty database in the program's folder, with another folder as
+''' the current directory, as when the program is started from a shortcut.
 ''' </summary>
 Public MustInherit Class BellDatabase
     Implements IDisposable
 
     Private ReadOnly _previous As String = Environment.CurrentDirectory
-    Protected ReadOnly Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
     Protected ReadOnly Bells As New ConManager()
+    Protected ReadOnly Folder As String = IO.Path.GetDirectoryName(Bells.DataBaseFile())
+    Private ReadOnly _shipped As Byte() = IO.File.ReadAllBytes(Bells.DataBaseFile())
 
     Protected Sub New()
-        IO.Directory.CreateDirectory(Folder)
-        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "dbSBInfo.accdb"), IO.Path.Combine(Folder, "dbSBInfo.accdb"))
-        Environment.CurrentDirectory = Folder
+        Environment.CurrentDirectory = IO.Path.GetTempPath()
     End Sub
 
     ''' <summary>Saves a bell as FrmAddNewBell does, ticked for the days named.</summary>
@@ -28,6 +27,9 @@ Public MustInherit Class BellDatabase
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Environment.CurrentDirectory = _previous
-        IO.Directory.Delete(Folder, True)
+        IO.File.WriteAllBytes(Bells.DataBaseFile(), _shipped)
+        For Each sound As String In {"Lec.mp3", "Break.mp3", "Dism.mp3"}
+            IO.File.Delete(IO.Path.Combine(Folder, sound))
+        Next
     End Sub
 End Class

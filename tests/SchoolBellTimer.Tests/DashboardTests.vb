@@ -28,15 +28,17 @@ Public Class DashboardTests
     End Sub
 
     <Fact>
-    Public Sub TimerTickPlaysTheBreakBellSavedForThisMinute()
+    Public Sub TimerTickPlaysTheBreakBellSavedForThisMinuteAndAimsAtTheNextMinute()
         ' A bell for this minute and the next, so the tick matches even when the minute turns.
         Dim thisMinute As Date = Now
         AddBell(thisMinute.ToString("HH:mm:00"), "Break", thisMinute.ToString("ddd"))
         AddBell(thisMinute.AddMinutes(1).ToString("HH:mm:00"), "Break", thisMinute.AddMinutes(1).ToString("ddd"))
-        IO.File.WriteAllText("Break.mp3", "")
+        IO.File.WriteAllText(IO.Path.Combine(Folder, "Break.mp3"), "")
         Using form As New FrmDashboard()
             GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.Timer1, {EventArgs.Empty})
-            Assert.Equal(Environment.CurrentDirectory & "\Break.mp3", form.AxWindowsMediaPlayer1.URL)
+            Assert.Equal(Folder & "\Break.mp3", form.AxWindowsMediaPlayer1.URL)
+            ' The next tick is due at the start of the coming minute.
+            Assert.InRange(Now.AddMilliseconds(form.Timer1.Interval).Second, 0, 1)
         End Using
     End Sub
 End Class
