@@ -31,14 +31,12 @@ Public Class ConManager
 
 #Region "Insert Bell Info Function"
     Public Function InsertNewBell(ByVal bellInfo As property_BellInfo) As Integer
-        Dim conM As New ConManager
         On Error Resume Next
         ' Under On Error Resume Next a failing step does not stop the method; if the ID cannot be
         ' read, 0 is returned.
         InsertNewBell = 0
         Dim conn As New ADODB.Connection
         Dim rs As New ADODB.Recordset
-        Dim strSql As String = ""
         conn.ConnectionString = GetConnectionString()
         conn.Open()
         rs.Open("Select * From tblBellInfo", conn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic, -1)
@@ -66,7 +64,6 @@ Public Class ConManager
 
 #Region "Match entry"
     Public Function isDuplicatBellEntry(ByVal bellTime As String, ByVal strDay As String) As Boolean
-        Dim conM As New ConManager
         isDuplicatBellEntry = False
         Dim conn As New ADODB.Connection
         Dim rs As New ADODB.Recordset
@@ -91,39 +88,36 @@ Public Class ConManager
 #End Region
 
 #Region "Show bells in table"
-    Public Sub BindBellInfo(ByRef tmp As DevComponents.DotNetBar.Controls.DataGridViewX)
-        tmp.Rows.Clear()
-        Dim conM As New ConManager
+    Public Sub BindBellInfo(ByRef grid As DevComponents.DotNetBar.Controls.DataGridViewX)
+        grid.Rows.Clear()
         Dim rowIndex As Integer = 0
         Dim strTime As String = ""
-        Dim conStr As ADODB.Connection = New ADODB.ConnectionClass
-        Dim rsStr As ADODB.Recordset = New ADODB.RecordsetClass
-        Dim strTemp As DateTime = Nothing
-        conStr.ConnectionString = GetConnectionString()
-        conStr.Open()
+        Dim conn As ADODB.Connection = New ADODB.ConnectionClass
+        Dim rs As ADODB.Recordset = New ADODB.RecordsetClass
+        Dim bellDateTime As DateTime = Nothing
+        conn.ConnectionString = GetConnectionString()
+        conn.Open()
 
-        rsStr.Open("Select * From tblBellInfo order by BellTime asc", conStr, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic, -1)
-        If rsStr.EOF = False Then rsStr.MoveFirst()
-        While rsStr.EOF = False
-            strTemp = CDate(rsStr.Fields("BellTime").Value)
+        rs.Open("Select * From tblBellInfo order by BellTime asc", conn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic, -1)
+        If rs.EOF = False Then rs.MoveFirst()
+        While rs.EOF = False
+            bellDateTime = CDate(rs.Fields("BellTime").Value)
             ' Parts are not zero-padded, so 08:05 shows as "8:5".
-            strTime = strTemp.Hour & ":" & strTemp.Minute
+            strTime = bellDateTime.Hour & ":" & bellDateTime.Minute
             ' Cell order must match the grid columns: ID, row index, time, type, then Mon through
             ' Sun.
-            tmp.Rows.Add(rsStr.Fields("ID").Value.ToString, rowIndex, strTime, rsStr.Fields("BellType").Value, rsStr.Fields("Mon").Value, rsStr.Fields("Tue").Value, rsStr.Fields("Wed").Value, rsStr.Fields("Thu").Value, rsStr.Fields("Fri").Value, rsStr.Fields("Sat").Value, rsStr.Fields("Sun").Value)
+            grid.Rows.Add(rs.Fields("ID").Value.ToString, rowIndex, strTime, rs.Fields("BellType").Value, rs.Fields("Mon").Value, rs.Fields("Tue").Value, rs.Fields("Wed").Value, rs.Fields("Thu").Value, rs.Fields("Fri").Value, rs.Fields("Sat").Value, rs.Fields("Sun").Value)
             rowIndex = rowIndex + 1
-            rsStr.MoveNext()
+            rs.MoveNext()
         End While
-        rsStr.Close()
-        conStr.Close()
+        rs.Close()
+        conn.Close()
     End Sub
 #End Region
 
 #Region "Delete bell info"
     Public Function DeleteBellInfo(ByRef bellid As Integer) As Boolean
-        Dim conM As New ConManager
         DeleteBellInfo = False
-        Dim strDepID As String = ""
         Dim conn As New ADODB.Connection
         Dim rs As New ADODB.Recordset
         conn.ConnectionString = GetConnectionString()
@@ -149,7 +143,6 @@ Public Class ConManager
 #Region "Check bell to play"
     Public Function CheckBellsToPlay(ByVal belltime As String, ByVal wday As String) As String
         CheckBellsToPlay = "No"
-        Dim conM As New ConManager
         Dim conn As New ADODB.Connection
         Dim rs As New ADODB.Recordset
         ' Rejected input returns "No".
