@@ -24,8 +24,8 @@ Public Class FrmManageBell
     End Function
 
 
-    Sub setParentForm(ByRef tmp As FrmDashboard)
-        dboard = tmp
+    Sub setParentForm(ByRef dashboard As FrmDashboard)
+        dboard = dashboard
     End Sub
 
     ''' <summary>
@@ -81,18 +81,17 @@ Public Class FrmManageBell
             ' Puts the working directory back after browsing in the dialog.
             openMP3Dialog.RestoreDirectory = True
             If openMP3Dialog.ShowDialog = Windows.Forms.DialogResult.OK Then
-                Dim filesourcePath As [String] = openMP3Dialog.FileName
-                Dim filedestPath As String = filesourcePath
+                Dim filesourcePath As String = openMP3Dialog.FileName
                 Dim lecDestpath As String = GetLectureMP3()
                 ' Nothing to copy when the chosen file is the bell itself.
-                If Path.GetFullPath(filedestPath).Equals(Path.GetFullPath(lecDestpath), StringComparison.OrdinalIgnoreCase) Then Exit Sub
+                If Path.GetFullPath(filesourcePath).Equals(Path.GetFullPath(lecDestpath), StringComparison.OrdinalIgnoreCase) Then Exit Sub
                 ' File.Copy without overwrite throws if the destination exists, so an earlier bell
                 ' is removed first.
                 If File.Exists(lecDestpath) Then
                     closePlayers()
                     File.Delete(lecDestpath)
                 End If
-                File.Copy(filedestPath, lecDestpath)
+                File.Copy(filesourcePath, lecDestpath)
 
 
                 setButtons()
@@ -110,16 +109,15 @@ Public Class FrmManageBell
             openMP3Dialog.Multiselect = False
             openMP3Dialog.RestoreDirectory = True
             If openMP3Dialog.ShowDialog = Windows.Forms.DialogResult.OK Then
-                Dim filesourcePath As [String] = openMP3Dialog.FileName
-                Dim filedestPath As String = filesourcePath
+                Dim filesourcePath As String = openMP3Dialog.FileName
                 Dim breakDestpath As String = GetBreakMP3()
                 ' Nothing to copy when the chosen file is the bell itself.
-                If Path.GetFullPath(filedestPath).Equals(Path.GetFullPath(breakDestpath), StringComparison.OrdinalIgnoreCase) Then Exit Sub
+                If Path.GetFullPath(filesourcePath).Equals(Path.GetFullPath(breakDestpath), StringComparison.OrdinalIgnoreCase) Then Exit Sub
                 If File.Exists(breakDestpath) Then
                     closePlayers()
                     File.Delete(breakDestpath)
                 End If
-                File.Copy(filedestPath, breakDestpath)
+                File.Copy(filesourcePath, breakDestpath)
 
                 setButtons()
             End If
@@ -135,16 +133,15 @@ Public Class FrmManageBell
             openMP3Dialog.Multiselect = False
             openMP3Dialog.RestoreDirectory = True
             If openMP3Dialog.ShowDialog = Windows.Forms.DialogResult.OK Then
-                Dim filesourcePath As [String] = openMP3Dialog.FileName
-                Dim filedestPath As String = filesourcePath
+                Dim filesourcePath As String = openMP3Dialog.FileName
                 Dim DismDestpath As String = GetDismMP3()
                 ' Nothing to copy when the chosen file is the bell itself.
-                If Path.GetFullPath(filedestPath).Equals(Path.GetFullPath(DismDestpath), StringComparison.OrdinalIgnoreCase) Then Exit Sub
+                If Path.GetFullPath(filesourcePath).Equals(Path.GetFullPath(DismDestpath), StringComparison.OrdinalIgnoreCase) Then Exit Sub
                 If File.Exists(DismDestpath) Then
                     closePlayers()
                     File.Delete(DismDestpath)
                 End If
-                File.Copy(filedestPath, DismDestpath)
+                File.Copy(filesourcePath, DismDestpath)
 
                 setButtons()
             End If
