@@ -18,8 +18,8 @@ Public Class FrmAddNewBell
     End Function
 #End Region
 #Region "PUBLIC METHODS"
-    Public Sub setParentForm(ByRef tmp As FrmDashboard)
-        dboard = tmp
+    Public Sub setParentForm(ByRef dashboard As FrmDashboard)
+        dboard = dashboard
     End Sub
 #End Region
 #Region "EVENTS"
@@ -39,25 +39,24 @@ Public Class FrmAddNewBell
         chkSat.Checked = True
     End Sub
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
-        Dim conm As ConManager = New ConManager()
         ' A selected time of midnight counts as no time chosen, so a bell can never be saved for
         ' 00:00.
         If bellTime.SelectedTime.ToString.Equals("00:00:00") Then
             Dim button As eTaskDialogButton = eTaskDialogButton.Ok
             Dim info As TaskDialogInfo = CreateTaskDialogIngo("Please Select Time For Bell", eTaskDialogIcon.Warning, button, "No Value")
-            Dim result As eTaskDialogResult = TaskDialog.Show(info)
+            TaskDialog.Show(info)
         ElseIf isDaySelected() = False Then
             Dim button As eTaskDialogButton = eTaskDialogButton.Ok
             Dim info As TaskDialogInfo = CreateTaskDialogIngo("Please Select Days For Bell To Play", eTaskDialogIcon.Warning, button, "No Value")
-            Dim result As eTaskDialogResult = TaskDialog.Show(info)
+            TaskDialog.Show(info)
         ElseIf ((rbBreak.Checked = False) And (rbLectureChange.Checked = False) And (rbSchoolDis.Checked = False)) Then
             Dim button As eTaskDialogButton = eTaskDialogButton.Ok
             Dim info As TaskDialogInfo = CreateTaskDialogIngo("Please Select Bell Type", eTaskDialogIcon.Warning, button, "No Value")
-            Dim result As eTaskDialogResult = TaskDialog.Show(info)
+            TaskDialog.Show(info)
         ElseIf isDuplicateEntry() = True Then
             Dim button As eTaskDialogButton = eTaskDialogButton.Ok
             Dim info As TaskDialogInfo = CreateTaskDialogIngo("Duplicate Same Time and Day Entry Found", eTaskDialogIcon.Warning, button, "Duplicate Entry Found")
-            Dim result As eTaskDialogResult = TaskDialog.Show(info)
+            TaskDialog.Show(info)
         Else
             ' These strings are what gets stored as the bell type, not the radio button captions.
             Dim bellType As String = ""
@@ -84,7 +83,7 @@ Public Class FrmAddNewBell
             If con.InsertNewBell(bellInfo) > 0 Then
                 Dim button As eTaskDialogButton = eTaskDialogButton.Ok
                 Dim info As TaskDialogInfo = CreateTaskDialogIngo("Record Saved Successfully", eTaskDialogIcon.Success, button, "Record Saved")
-                Dim result As eTaskDialogResult = TaskDialog.Show(info)
+                TaskDialog.Show(info)
             End If
             ' The dashboard is refreshed and the dialog closed even when the insert reports no
             ' rows. In that case only the success message is skipped.

@@ -96,12 +96,12 @@ Public Class FrmDashboard
     Private Sub btnRemove_Click(sender As Object, e As EventArgs) Handles btnRemove.Click
 
         If DataGridViewX1.SelectedRows.Count > 0 Then
-            Dim BangleName As String = ""
+            Dim bellTimeText As String = ""
             ' Column indexes follow the designer order: 0 is the hidden bellID and 2 is bellTime.
             ' Reordering the columns breaks this and the delete below.
-            BangleName = DataGridViewX1.Item(2, DataGridViewX1.CurrentRow.Index).Value.ToString()
+            bellTimeText = DataGridViewX1.Item(2, DataGridViewX1.CurrentRow.Index).Value.ToString()
             Dim Bt As eTaskDialogButton = eTaskDialogButton.Yes Or eTaskDialogButton.No
-            Dim Res As eTaskDialogResult = TaskDialog.Show(CreateTaskDialogIngo("Are you sure want to remove bell : " & BangleName, eTaskDialogIcon.AlertError, Bt, "Delete"))
+            Dim Res As eTaskDialogResult = TaskDialog.Show(CreateTaskDialogIngo("Are you sure want to remove bell : " & bellTimeText, eTaskDialogIcon.AlertError, Bt, "Delete"))
 
             If Res = eTaskDialogResult.Yes Then
                 Dim ConMgr As New ConManager()
@@ -109,14 +109,14 @@ Public Class FrmDashboard
                     ' Integer.Parse throws if the ID cell is not a whole number.
                     If .DeleteBellInfo(Integer.Parse(DataGridViewX1.Item(0, DataGridViewX1.CurrentRow.Index).Value.ToString())) = True Then
                         Dim bt2 As eTaskDialogButton = eTaskDialogButton.Ok
-                        Dim Res2 As eTaskDialogResult = TaskDialog.Show(CreateTaskDialogIngo("Bell Successfully Deleted", eTaskDialogIcon.Information, bt2, "No Value"))
+                        TaskDialog.Show(CreateTaskDialogIngo("Bell Successfully Deleted", eTaskDialogIcon.Information, bt2, "No Value"))
                     End If
                 End With
                 BindBellInfo()
             End If
         Else
             Dim bt As eTaskDialogButton = eTaskDialogButton.Ok
-            Dim Res As eTaskDialogResult = TaskDialog.Show(CreateTaskDialogIngo("Please Select Bell To Remove", eTaskDialogIcon.Warning, bt, "No Value Selected"))
+            TaskDialog.Show(CreateTaskDialogIngo("Please Select Bell To Remove", eTaskDialogIcon.Warning, bt, "No Value Selected"))
 
         End If
 
